@@ -22,8 +22,8 @@ Public Class isession
             ProgressBarItem1.Value = 0
         Else
             ' Scales the loaded fraction to the bar's range, e.g. 50 of 200 with Maximum 100 gives
-            ' 25; Math.Min caps the value if progress runs past the reported maximum.
-            ProgressBarItem1.Value = Math.Min(ProgressBarItem1.Maximum, Convert.ToInt32(Math.Floor(ProgressBarItem1.Maximum * (iProgress / iProgressMax))))
+            ' 25; Math.Min caps the value if progress runs past the reported maximum, or that maximum is 0.
+            ProgressBarItem1.Value = Convert.ToInt32(Math.Min(ProgressBarItem1.Maximum, Math.Floor(ProgressBarItem1.Maximum * (iProgress / iProgressMax))))
             ' On reset the label keeps its last text until DocumentCompleted sets it back to DONE.
             LabelItem1.Text = ProgressBarItem1.Value & "% DONE"
         End If

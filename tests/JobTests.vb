@@ -111,6 +111,8 @@ Public Class JobTests
         Assert.Equal("25% DONE", label.Text)
         Raise(session.WebBrowser1, "OnProgressChanged", New WebBrowserProgressChangedEventArgs(300, 200))
         Assert.Equal(100, progress.Value)
+        Raise(session.WebBrowser1, "OnProgressChanged", New WebBrowserProgressChangedEventArgs(50, 0))
+        Assert.Equal(100, progress.Value)
         Raise(session.WebBrowser1, "OnProgressChanged", New WebBrowserProgressChangedEventArgs(0, 200))
         Assert.Equal(0, progress.Value)
         Assert.Equal("100% DONE", label.Text)
