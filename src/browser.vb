@@ -1,11 +1,11 @@
 Public Class browser
     Private Sub browser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim f6 As New isession()
+        Dim session As New isession()
         ' MdiParent must be set before Show, and it works only because this form sets
         ' IsMdiContainer; otherwise the assignment throws.
-        f6.MdiParent = Me 'sets form as MDI parent
-        f6.WebBrowser1.Navigate("http://www.homepage.example/") 'navigates to webpage
-        f6.Show()
+        session.MdiParent = Me 'sets form as MDI parent
+        session.WebBrowser1.Navigate("http://www.homepage.example/") 'navigates to webpage
+        session.Show()
     End Sub
 
     Private Sub NavigationPane1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -35,19 +35,19 @@ Public Class browser
     ''' duplicate windows.
     ''' </summary>
     Private Sub ButtonX19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX19.Click
-        Dim f4 As New isession()
-        f4.MdiParent = Me 'sets form as MDI parent
-        f4.WebBrowser1.Navigate(Me.TextBoxX2.Text) 'navigates to webpage
-        f4.Show()
+        Dim session As New isession()
+        session.MdiParent = Me 'sets form as MDI parent
+        session.WebBrowser1.Navigate(Me.TextBoxX2.Text) 'navigates to webpage
+        session.Show()
     End Sub
 
     Private Sub TextBoxX2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxX2.KeyDown
         ' Repeats the Go button's steps, so both paths must be changed together.
         If e.KeyCode = Keys.Enter Then 'if the Enter Key is pressed
-            Dim f4 As New isession()
-            f4.MdiParent = Me 'sets form as MDI parent
-            f4.WebBrowser1.Navigate(Me.TextBoxX2.Text) 'navigates to webpage
-            f4.Show()
+            Dim session As New isession()
+            session.MdiParent = Me 'sets form as MDI parent
+            session.WebBrowser1.Navigate(Me.TextBoxX2.Text) 'navigates to webpage
+            session.Show()
         End If
     End Sub
 
