@@ -1,8 +1,8 @@
 ''' <summary>
-''' One test a job of ../shared/JOBS.md, through the real forms as the program joins them: the
-''' main window is shown, so its Load opens the first session window.
+''' One test for each thing a user does with iBrowser, through the real forms as the program joins
+''' them: the main window is shown, so its Load opens the first session window.
 ''' </summary>
-Public Class JobTests
+Public Class BrowserTests
     Implements IDisposable
 
     Private ReadOnly main As New browser()
